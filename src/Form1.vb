@@ -77,7 +77,7 @@ Public Class Form1
         ' Builds YYMMDD. "0" & Month then Right(…, 2) pads 3 to "03" and leaves 12 as "12".
         TextB7.Text = (Strings.Right(Year(System.DateTime.Today), 2) _
      & Strings.Right("0" & Month(System.DateTime.Today), 2) _
-     & Strings.Right("0" & Day(System.DateTime.Today), 2))
+     & Strings.Right("0" & DateAndTime.Day(System.DateTime.Today), 2))
 
         ' "temp0" & 1 gives "temp01", a folder relative to the working directory.
         TextB1.Text = ("temp0" & user_id)
