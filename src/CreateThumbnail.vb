@@ -12,7 +12,7 @@ Class CreateThumbnail
 
         Dim file As String
 
-        Dim farray() As String = System.IO.Directory.GetFiles(dir, "*.jpg")
+        Dim farray() As String = System.IO.Directory.GetFiles(dir).Where(Function(f) f.EndsWith(".jpg", StringComparison.OrdinalIgnoreCase)).ToArray()
 
         Dim canvas As Graphics
         Dim bmp As Bitmap
@@ -58,7 +58,7 @@ Class CreateThumbnail
 
             bmp = New Bitmap(original, rw, rs)
 
-            bmp.Save(dir & "\" & nn & Path.GetFileName(file), ImageFormat.Jpeg)
+            bmp.Save(dir & IO.Path.DirectorySeparatorChar & nn & Path.GetFileName(file), ImageFormat.Jpeg)
 
             canvas.Dispose()
             bmp.Dispose()

@@ -134,7 +134,7 @@ Public Class Form1
             Else
                 ' The temp folder is empty, so the slideshow advances by at most one picture per
                 ' tick. filecounter is the index of the next jpg in newdir to show.
-                addfilename = System.IO.Directory.GetFiles(newdir, "*.jpg")
+                addfilename = System.IO.Directory.GetFiles(newdir).Where(Function(f) f.EndsWith(".jpg", StringComparison.OrdinalIgnoreCase)).ToArray()
                 If addfilename.Length > filecounter Then
                     'カレントを更新する
                     If addfilename(filecounter) <> carentfile Then
@@ -176,7 +176,7 @@ Public Class Form1
             If ta_ID <> "0000000000" Then
                 For i = 0 To addfilename.Length - 1
                     newfilename = addfilename(i)
-                    f0len = InStrRev(newfilename, "\")
+                    f0len = InStrRev(newfilename, IO.Path.DirectorySeparatorChar)
                     f000 = Strings.Right(newfilename, 4)
                     If f000 = ".jpg" Or f000 = ".JPG" Then
                         Dim rnd As New System.Random
@@ -197,7 +197,7 @@ Public Class Form1
                         ' The original is deleted first. The rename then needs TextB1\_<original
                         ' name> to exist, for example temp01\_IMG1.jpg for temp01\IMG1.jpg.
                         Kill(newfilename)
-                        newfilename = TextB1.Text & "\_" & _
+                        newfilename = TextB1.Text & IO.Path.DirectorySeparatorChar & "_" & _
                             newfilename.Substring(f0len, newfilename.Length - f0len)
                         My.Computer.FileSystem.RenameFile(newfilename, ririk)
 
@@ -220,7 +220,7 @@ Public Class Form1
         ' take.log is opened relative to the working directory and appended to, one full path per
         ' line.
         Dim writer As New System.IO.StreamWriter("take.log", True)
-        writer.WriteLine(newdir & "\" & newname)
+        writer.WriteLine(newdir & IO.Path.DirectorySeparatorChar & newname)
         writer.Close()
     End Sub
 

@@ -23,15 +23,15 @@ Module Module1
             ' MkDir raises an error when a folder already exists, so errors are ignored from here
             ' on. Parents are created before children.
             On Error Resume Next
-            folname = folname & "\" & Form1.ComboBox1.Text
+            folname = folname & IO.Path.DirectorySeparatorChar & Form1.ComboBox1.Text
             FileSystem.MkDir(folname)
-            FileSystem.MkDir(folname & "\" & tA)
-            FileSystem.MkDir(folname & "\" & tA & "\" & tB)
-            FileSystem.MkDir(folname & "\" & tA & "\" & tB & "\" & tC)
+            FileSystem.MkDir(folname & IO.Path.DirectorySeparatorChar & tA)
+            FileSystem.MkDir(folname & IO.Path.DirectorySeparatorChar & tA & IO.Path.DirectorySeparatorChar & tB)
+            FileSystem.MkDir(folname & IO.Path.DirectorySeparatorChar & tA & IO.Path.DirectorySeparatorChar & tB & IO.Path.DirectorySeparatorChar & tC)
 
-            changeDirName = folname & "\" & tA & "\" & tB & "\" & tC
+            changeDirName = folname & IO.Path.DirectorySeparatorChar & tA & IO.Path.DirectorySeparatorChar & tB & IO.Path.DirectorySeparatorChar & tC
             Dim addFN As String
-            addFN = "\" & Form1.TextB7.Text
+            addFN = IO.Path.DirectorySeparatorChar & Form1.TextB7.Text
             FileSystem.MkDir(changeDirName & addFN)
             changeDirName = changeDirName & addFN
         Else
@@ -138,8 +138,8 @@ Module Module1
             On Error Resume Next
 
             Dim folname As String
-            ' The path here is share, the three digit groups, the category, then TextB7.
-            folname = Form1.TextB2.Text & "\" & tA & "\" & tB & "\" & tC & "\" & Form1.ComboBox1.Text & "\" & Form1.TextB7.Text
+            ' The path here is share, the category, the three digit groups, then TextB7, as changeDirName makes it.
+            folname = Form1.TextB2.Text & IO.Path.DirectorySeparatorChar & Form1.ComboBox1.Text & IO.Path.DirectorySeparatorChar & tA & IO.Path.DirectorySeparatorChar & tB & IO.Path.DirectorySeparatorChar & tC & IO.Path.DirectorySeparatorChar & Form1.TextB7.Text
             If IO.Directory.Exists(folname) Then
                 Form1.WebBrowser1.Navigate(folname)
             Else

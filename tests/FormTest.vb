@@ -1,7 +1,7 @@
 ' What the tests share: each begins behind the licence check, as Form1_Load does after it, with
 ' a new working folder and a new default instance of Form1, which is never shown.
 Public MustInherit Class FormTest
-    Protected Work As String
+    Protected Work, Primary, Backup As String
     ''' <summary>Titles of the modal boxes and dialogs answered, in order.</summary>
     Protected Seen As New List(Of String)
 
@@ -20,12 +20,35 @@ Public MustInherit Class FormTest
         Work = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(Path.Combine(Work, "temp01"))
         Environment.CurrentDirectory = Work
+        Primary = Directory.CreateDirectory(Path.Combine(Work, "primary")).FullName
+        Backup = Directory.CreateDirectory(Path.Combine(Work, "backup")).FullName
         MyProject.Forms.Form1 = Nothing
         Form1.GroupBox1.Visible = False
         Form1.ProgressBar1.Minimum = 0
         Form1.ProgressBar1.Maximum = 1
         Form1.TextB1.Text = "temp01"
         Form1.TextB7.Text = "261216"
+    End Sub
+
+    ''' <summary>Fills every field as a user does: the folders, size 800, the ID and the category "cat".</summary>
+    Protected Sub Fill(id As String)
+        Form1.TextB2.Text = Primary
+        Form1.TextB3.Text = Backup
+        Form1.TextB4.Text = "800"
+        Form1.ComboBox1.Text = "cat"
+        Form1.TextB6.Text = id
+    End Sub
+
+    ''' <summary>The folder of ID 12345, category "cat" and date 261216 under a root folder.</summary>
+    Protected Shared Function Leaf(root As String) As String
+        Return Path.Combine(root, "cat", "000", "012", "345", "261216")
+    End Function
+
+    ''' <summary>Writes a 1200x900 photo.</summary>
+    Protected Shared Sub Photo(file As String)
+        Using picture As New Drawing.Bitmap(1200, 900)
+            picture.Save(file, Drawing.Imaging.ImageFormat.Jpeg)
+        End Using
     End Sub
 
     ''' <summary>Raises an event as the program joins it, through the control's own protected method.</summary>
