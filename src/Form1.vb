@@ -69,6 +69,8 @@ Public Class Form1
             TextB6.Text = data(4)
             ComboBox1.Items.AddRange(data(5).Split(","))
         End If
+        Do While LANkensaku() = 0 AndAlso showmsg(8) = MsgBoxResult.Yes
+        Loop
 
         ProgressBar1.Minimum = 0
         ProgressBar1.Maximum = 1
@@ -444,15 +446,15 @@ Public Class Form1
         Button14.Visible = False
         受信確認()
     End Sub
-    Private Sub TB1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TB1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextB1.TextChanged
         受信確認()
     End Sub
 
-    Private Sub TB2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TB2_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextB2.TextChanged
         受信確認()
     End Sub
 
-    Private Sub TB3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TB3_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextB3.TextChanged
         受信確認()
     End Sub
     Private Sub TextB6_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextB6.GotFocus

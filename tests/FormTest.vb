@@ -3,7 +3,7 @@
 Public MustInherit Class FormTest
     Protected Work, Primary, Backup As String
     ''' <summary>Titles of the modal boxes and dialogs answered, in order.</summary>
-    Protected Seen As New List(Of String)
+    Protected Seen As List(Of String)
 
     Protected Shared ReadOnly Property Form1 As WindowsApplication1.Form1
         Get
@@ -17,6 +17,7 @@ Public MustInherit Class FormTest
     End Function
 
     <SetUp> Public Sub BeginBehindLicenceCheck()
+        Seen = New List(Of String)
         Work = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(Path.Combine(Work, "temp01"))
         Environment.CurrentDirectory = Work
@@ -64,10 +65,12 @@ Public MustInherit Class FormTest
     Protected Sub Answering(action As Action, ParamArray answers() As String)
         Dim queue As New Queue(Of String)(answers)
         Dim timer As New Timer With {.Interval = 50}
+        Dim answered As Form = Nothing
         AddHandler timer.Tick,
             Sub()
                 Dim box = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal)
-                If box Is Nothing Then Exit Sub
+                If box Is Nothing OrElse box Is answered Then Exit Sub
+                answered = box
                 Seen.Add(box.Text)
                 If queue.Count = 0 Then box.Close() : Exit Sub
                 Dim answer = queue.Dequeue().Split("|"c)
