@@ -8,9 +8,9 @@ Public Class Form3
     End Sub
 
     Private Sub Form3_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
-        ' Skips the Resize raised at the 292-pixel design width. The photo is drawn once the form
-        ' is maximized and on later resizes.
-        If Form1.TextB8.Text <> "" And Me.Width > 300 Then
+        ' Skips the Resize raised while the form is made, at its design width or scaled to the
+        ' screen's font. The photo is drawn once the form is maximized and on later resizes.
+        If Form1.TextB8.Text <> "" And Me.IsHandleCreated Then
             setscreen(Form1.TextB8.Text)
         End If
     End Sub

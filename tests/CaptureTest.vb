@@ -6,7 +6,7 @@ Public Class CaptureTest
         Photo("temp01/a.jpg")
         Photo("temp01/B.JPG")
         Raise(Form1.Timer1, "OnTick")
-        Dim names = Directory.GetFiles(Leaf(Primary)).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(n) n(19)).ToArray()
+        Dim names = Directory.GetFiles(Leaf(Primary)).Select(Function(f) Path.GetFileName(f)).OrderBy(Function(n) n).ToArray()
         Assert.AreEqual(2, names.Length)
         Dim stamp = "12345_" & Now.ToString("yyMMdd")
         StringAssert.IsMatch("^" & stamp & "\d{6}_0\.(jpg|JPG)$", names(0))

@@ -31,6 +31,11 @@ Public MustInherit Class FormTest
         Form1.TextB7.Text = "261216"
     End Sub
 
+    <TearDown> Public Sub RemoveWorkingFolder()
+        Environment.CurrentDirectory = Path.GetTempPath()
+        Directory.Delete(Work, True)
+    End Sub
+
     ''' <summary>Fills every field as a user does: the folders, size 800, the ID and the category "cat".</summary>
     Protected Sub Fill(id As String)
         Form1.TextB2.Text = Primary
