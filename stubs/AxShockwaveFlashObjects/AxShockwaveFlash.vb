@@ -1,8 +1,6 @@
 ' Stand-in for the Flash Player ActiveX control, which has no COM host here. It plays no movie:
 ' Play shows the picture file named by the variable "_root.fname", the one file the program
 ' hands the movie, so the slideshow can be seen.
-Imports System.Collections.Generic
-Imports System.Windows.Forms
 
 Public Class AxShockwaveFlash
     Inherits PictureBox
