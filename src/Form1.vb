@@ -13,7 +13,8 @@ Public Class Form1
     Private addfilename() As String
     Private fCounter As Integer
     ''' <summary>
-    ''' Number of jpgs in newdir already handed to the slideshow. Reset to 0 on Start.
+    ''' Number of jpgs in newdir already handed to the slideshow. Reset to 0 on Start and when newdir
+    ''' changes.
     ''' </summary>
     Private filecounter As Integer
     Private newdir As String
@@ -121,8 +122,9 @@ Public Class Form1
             ' Load set Minimum 0 and Maximum 1; the designer values of 1 and 10 would reject 0.
             ProgressBar1.Value = 0 - ProgressBar1.Value + 1
             ' From here a failing statement raises nothing and the next one runs. If GetFiles
-            ' fails, addfilename keeps whatever it held before.
+            ' fails, addfilename stays Nothing and the tick ends.
             On Error Resume Next
+            addfilename = Nothing
             addfilename = System.IO.Directory.GetFiles(TextB1.Text)
             If addfilename Is Nothing Then
                 Exit Sub
@@ -133,10 +135,14 @@ Public Class Form1
                 ' Polling stops before the batch is processed.
                 Timer1.Enabled = False
                 photoCatcher()
+                ' Polling starts again once the batch is done, or has failed and is tried again.
+                Timer1.Enabled = True
             Else
                 ' The temp folder is empty, so the slideshow advances by at most one picture per
                 ' tick. filecounter is the index of the next jpg in newdir to show.
                 addfilename = System.IO.Directory.GetFiles(newdir).Where(Function(f) f.EndsWith(".jpg", StringComparison.OrdinalIgnoreCase)).ToArray()
+                ' A new folder, for a new ID, category or date, is shown from its first jpg.
+                If InStr(carentfile, newdir) <> 1 Then filecounter = 0
                 If addfilename.Length > filecounter Then
                     'カレントを更新する
                     If addfilename(filecounter) <> carentfile Then
@@ -171,7 +177,6 @@ Public Class Form1
             If TextB4.Text <> "" Then
                 CreateThumbnail.resizepicture2(TextB1.Text, "_")
             End If
-            Timer1.Enabled = True
             ProgressBar1.Value = 1
             s3a = ""
             ' With no usable ID, the files stay in TextB1 and are found again on the next tick.
@@ -196,11 +201,14 @@ Public Class Form1
                                 & i & f000
                         f = ririk.Length
                         s3a = s3a & ririk & ","
-                        ' The original is deleted first. The rename then needs TextB1\_<original
-                        ' name> to exist, for example temp01\_IMG1.jpg for temp01\IMG1.jpg.
-                        Kill(newfilename)
-                        newfilename = TextB1.Text & IO.Path.DirectorySeparatorChar & "_" & _
-                            newfilename.Substring(f0len, newfilename.Length - f0len)
+                        ' With a size set, the original is deleted and its resized copy
+                        ' TextB1\_<original name> is renamed, for example temp01\_IMG1.jpg for
+                        ' temp01\IMG1.jpg. With no size, the original itself is renamed.
+                        If TextB4.Text <> "" Then
+                            Kill(newfilename)
+                            newfilename = TextB1.Text & IO.Path.DirectorySeparatorChar & "_" & _
+                                newfilename.Substring(f0len, newfilename.Length - f0len)
+                        End If
                         My.Computer.FileSystem.RenameFile(newfilename, ririk)
 
                         RichTextBox1.Text = ririk & vbNewLine & RichTextBox1.Text
@@ -215,8 +223,8 @@ Public Class Form1
         End If
     End Sub
     Private Sub save_my_log(ByVal newname As String, ByVal i As Integer)
-        ' newdir is recomputed only for i = 0. Later files in the batch reuse that value.
-        If i < 1 Then
+        ' newdir is recomputed when it is not this ID's folder, whichever entry of the batch comes first.
+        If newdir <> changeDirName(TextB6.Text, TextB2.Text) Then
             newdir = changeDirName(TextB6.Text, TextB2.Text)
         End If
         ' take.log is opened relative to the working directory and appended to, one full path per

@@ -154,8 +154,11 @@ Module Module1
     Public Sub loadmypic(ByVal obj As Object, ByVal i As Integer, ByVal s As String, ByVal mode As String)
         obj.Image = Image.FromFile(s)
         rt = obj.Width / obj.Image.Width
-        ' Stretches the photo to the box size without keeping its aspect ratio.
+        ' Stretches the photo to the box size without keeping its aspect ratio. The loaded photo is
+        ' then disposed, which releases its file.
+        Dim loaded As Image = obj.Image
         obj.Image = Magnify(obj.Image, obj.Width, obj.Height, InterpolationMode.HighQualityBicubic)
+        loaded.Dispose()
         Select Case i
             Case 1
                 ' Rotate180FlipX amounts to a vertical flip. Only cases 1 and 3 flip, and only
@@ -182,6 +185,7 @@ Module Module1
         Dim g As Graphics = Graphics.FromImage(NewBmp)
         g.InterpolationMode = Quality
         g.DrawImage(Source, Dest)
+        g.Dispose()
         Return NewBmp
     End Function
     Public Sub setscreen(ByVal s As String)

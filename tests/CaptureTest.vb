@@ -22,6 +22,29 @@ Public Class CaptureTest
         CollectionAssert.AreEquivalent(names.Select(Function(n) Path.Combine(Leaf(Primary), n)), File.ReadAllLines("take.log"))
     End Sub
 
+    <Test> Public Sub PhotosKeepTheirSizeWithoutASizeSetting()
+        Fill("12345")
+        Form1.TextB4.Text = ""
+        Photo("temp01/a.jpg")
+        Raise(Form1.Timer1, "OnTick")
+        Dim filed = Directory.GetFiles(Leaf(Primary))
+        Assert.AreEqual(1, filed.Length)
+        Using picture = Drawing.Image.FromFile(filed(0))
+            Assert.AreEqual(1200, picture.Width)
+        End Using
+    End Sub
+
+    <Test> Public Sub UnfinishedPhotoIsTakenOnTheNextTick()
+        Fill("12345")
+        Form1.Timer1.Enabled = True
+        File.WriteAllBytes("temp01/a.jpg", {})
+        Raise(Form1.Timer1, "OnTick")
+        Assert.IsTrue(Form1.Timer1.Enabled)
+        Photo("temp01/a.jpg")
+        Raise(Form1.Timer1, "OnTick")
+        Assert.AreEqual(1, Directory.GetFiles(Leaf(Primary)).Length)
+    End Sub
+
     <Test> Public Sub PhotosStayWithoutAnId()
         Fill("0")
         Photo("temp01/a.jpg")
@@ -50,6 +73,31 @@ Public Class CaptureTest
         Next
         CollectionAssert.AreEquivalent(Directory.GetFiles(Leaf(Primary)), shown.Take(2))
         Assert.AreEqual(shown(1), shown(2))
+    End Sub
+
+    <Test> Public Sub SlideshowGoesOnWithANewId()
+        Fill("12345")
+        Raise(Form1.Button6, "OnClick")
+        Photo(Path.Combine(Leaf(Primary), "1.jpg"))
+        Photo(Path.Combine(Leaf(Primary), "2.jpg"))
+        Raise(Form1.Timer1, "OnTick")
+        Raise(Form1.Timer1, "OnTick")
+        Form1.TextB6.Text = "678"
+        Photo("temp01/a.jpg")
+        Raise(Form1.Timer1, "OnTick")
+        Raise(Form1.Timer1, "OnTick")
+        StringAssert.StartsWith(Path.Combine(Primary, "cat", "000", "000", "678"), Form1.AxShockwaveFlash1.ImageLocation)
+    End Sub
+
+    <Test> Public Sub LostTempFolderLeavesTheFiledPhotos()
+        Fill("12345")
+        Raise(Form1.Button6, "OnClick")
+        Photo(Path.Combine(Leaf(Primary), "1.jpg"))
+        Raise(Form1.Timer1, "OnTick")
+        Directory.Delete("temp01")
+        Raise(Form1.Timer1, "OnTick")
+        CollectionAssert.AreEqual({Path.Combine(Leaf(Primary), "1.jpg")}, Directory.GetFiles(Leaf(Primary)))
+        Assert.IsTrue(Form1.Timer1.Enabled)
     End Sub
 
     <Test> Public Sub StartIsEnabledOnlyWithEveryField()
