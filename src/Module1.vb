@@ -11,12 +11,11 @@ Module Module1
     Public Function changeDirName(ByVal ptNo As String, ByVal folname As String) As String
         ' With no patient number, folname is returned unchanged and no folders are created.
         If Form1.TextB6.Text <> "" Then
-            Dim r As String
-            r = ("00000000" & ptNo).Length
+            ptNo = "00000000" & ptNo
             ' Pads to nine digits and keeps the last nine. "12345" becomes "000012345", split into
             ' "000", "012" and "345". An empty ptNo makes the start index -1, which Substring
             ' rejects.
-            ptNo = ("00000000" & ptNo).Substring(CDbl(r) - 9, 9)
+            ptNo = ptNo.Substring(ptNo.Length - 9, 9)
             Dim tA As String = ptNo.Substring(0, 3)
             Dim tB As String = ptNo.Substring(3, 3)
             Dim tC As String = ptNo.Substring(ptNo.Length - 3, 3)
@@ -128,10 +127,8 @@ Module Module1
         Form1.TextB6.Text <> "" And Form1.TextB7.Text <> "" And Form1.ComboBox1.Text <> "" Then
             Form1.Button6.Enabled = True
             Dim r As String
-            r = Form1.TextB6.Text
-            Dim r2 As String
-            r2 = ("00000000" & r).Length
-            r = ("00000000" & r).Substring(CDbl(r2) - 9, 9)
+            r = "00000000" & Form1.TextB6.Text
+            r = r.Substring(r.Length - 9, 9)
             Dim tA As String = r.Substring(0, 3)
             Dim tB As String = r.Substring(3, 3)
             Dim tC As String = r.Substring(r.Length - 3, 3)
