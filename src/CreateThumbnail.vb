@@ -8,7 +8,7 @@ Class CreateThumbnail
 
 
     Overloads Shared Sub resizepicture2(ByVal dir As String, ByVal nn As String)
-        Dim rs, rw, rh, cnt As Integer
+        Dim rs, rw, cnt As Integer
 
         Dim file As String
 

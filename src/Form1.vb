@@ -170,15 +170,12 @@ Public Class Form1
             ' "0000000123". An empty ID or "0" gives "0000000000", and the batch is skipped.
             Dim ta_ID As String = "0000000000" & TextB6.Text
             ta_ID = ta_ID.Substring(ta_ID.Length - 10, 10)
-            Dim s3a As String
             Dim f0len As Integer
             Dim f000 As String
-            Dim f, t As Integer
             If TextB4.Text <> "" Then
                 CreateThumbnail.resizepicture2(TextB1.Text, "_")
             End If
             ProgressBar1.Value = 1
-            s3a = ""
             ' With no usable ID, the files stay in TextB1 and are found again on the next tick.
             If ta_ID <> "0000000000" Then
                 For i = 0 To addfilename.Length - 1
@@ -186,7 +183,6 @@ Public Class Form1
                     f0len = InStrRev(newfilename, IO.Path.DirectorySeparatorChar)
                     f000 = Strings.Right(newfilename, 4)
                     If f000 = ".jpg" Or f000 = ".JPG" Then
-                        Dim rnd As New System.Random
                         ' The new name is <TextB6>_YYMMDDhhmmss_<i><ext>, for example
                         ' 123_YYMMDDhhmmss_0.jpg. i is the index in addfilename, so files renamed
                         ' in the same second get distinct names. Non-jpg entries still use up an
@@ -199,8 +195,6 @@ Public Class Form1
                                 & Strings.Right("0" & Now.Minute, 2) _
                                 & Strings.Right("0" & Now.Second, 2) & "_" _
                                 & i & f000
-                        f = ririk.Length
-                        s3a = s3a & ririk & ","
                         ' With a size set, the original is deleted and its resized copy
                         ' TextB1\_<original name> is renamed, for example temp01\_IMG1.jpg for
                         ' temp01\IMG1.jpg. With no size, the original itself is renamed.
