@@ -171,7 +171,7 @@ Public Class Form1
             Dim ta_ID As String = "0000000000" & TextB6.Text
             ta_ID = ta_ID.Substring(ta_ID.Length - 10, 10)
             Dim f0len As Integer
-            Dim f000 As String
+            Dim extension As String
             If TextB4.Text <> "" Then
                 CreateThumbnail.resizepicture2(TextB1.Text, "_")
             End If
@@ -181,20 +181,20 @@ Public Class Form1
                 For i = 0 To addfilename.Length - 1
                     newfilename = addfilename(i)
                     f0len = InStrRev(newfilename, IO.Path.DirectorySeparatorChar)
-                    f000 = Strings.Right(newfilename, 4)
-                    If f000 = ".jpg" Or f000 = ".JPG" Then
+                    extension = Strings.Right(newfilename, 4)
+                    If extension = ".jpg" Or extension = ".JPG" Then
                         ' The new name is <TextB6>_YYMMDDhhmmss_<i><ext>, for example
                         ' 123_YYMMDDhhmmss_0.jpg. i is the index in addfilename, so files renamed
                         ' in the same second get distinct names. Non-jpg entries still use up an
                         ' index.
-                        Dim ririk As String = TextB6.Text & "_" _
+                        Dim newname As String = TextB6.Text & "_" _
                                 & Strings.Right(Now.Year, 2) _
                                 & Strings.Right("0" & Now.Month, 2) _
                                 & Strings.Right("0" & Now.Day, 2) _
                                 & Strings.Right("0" & Now.Hour, 2) _
                                 & Strings.Right("0" & Now.Minute, 2) _
                                 & Strings.Right("0" & Now.Second, 2) & "_" _
-                                & i & f000
+                                & i & extension
                         ' With a size set, the original is deleted and its resized copy
                         ' TextB1\_<original name> is renamed, for example temp01\_IMG1.jpg for
                         ' temp01\IMG1.jpg. With no size, the original itself is renamed.
@@ -203,10 +203,10 @@ Public Class Form1
                             newfilename = TextB1.Text & IO.Path.DirectorySeparatorChar & "_" & _
                                 newfilename.Substring(f0len, newfilename.Length - f0len)
                         End If
-                        My.Computer.FileSystem.RenameFile(newfilename, ririk)
+                        My.Computer.FileSystem.RenameFile(newfilename, newname)
 
-                        RichTextBox1.Text = ririk & vbNewLine & RichTextBox1.Text
-                        save_my_log(ririk, i)
+                        RichTextBox1.Text = newname & vbNewLine & RichTextBox1.Text
+                        save_my_log(newname, i)
                     End If
                 Next i
                 コピー実行()
