@@ -470,7 +470,7 @@ Public Class Form1
         受信確認()
     End Sub
 
-    Private Sub GroupBox2_Click(sender As Object, e As EventArgs) Handles GroupBox1.Click
+    Private Sub GroupBox1_Click(sender As Object, e As EventArgs) Handles GroupBox1.Click
         GroupBox1.Visible = False
     End Sub
 
