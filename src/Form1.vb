@@ -120,7 +120,7 @@ Public Class Form1
         If System.IO.Directory.Exists(TextB2.Text) Then
             ' Flips the bar between 0 and 1 on every tick as a heartbeat. This only works because
             ' Load set Minimum 0 and Maximum 1; the designer values of 1 and 10 would reject 0.
-            ProgressBar1.Value = 0 - ProgressBar1.Value + 1
+            ProgressBar1.Value = 1 - ProgressBar1.Value
             ' From here a failing statement raises nothing and the next one runs. If GetFiles
             ' fails, addfilename stays Nothing and the tick ends.
             On Error Resume Next
